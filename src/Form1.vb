@@ -1,0 +1,138 @@
+Public Class Form1
+
+
+    Private Sub TextBoxNotadelaclase_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+
+
+    Private Sub ButtonIniciaraingresarlasnotas_Click(sender As Object, e As EventArgs) Handles ButtonIniciaraingresarlasnotas.Click
+
+        ' The exact placeholder text is the only guard. Without it, Val gives 0, the loop is
+        ' skipped and 0/0 shows NaN.
+        If ComboBoxCantidaddeClases.Text = "SELECCIONE" Then
+
+            MsgBox("Deber seleccionar la cantidad de Clases Antes de continuar", MsgBoxStyle.Exclamation)
+
+        Else
+
+            'trasnformar text del combo a val de numeros para que me deje colocar lo que haya colocado dentro del combo
+
+            Dim contador As Double
+            contador = Val(ComboBoxCantidaddeClases.Text)
+            Dim nota As Double
+            Dim indice As Double = 0
+            Dim indicedeperiodo As Double
+
+            For i = 1 To contador
+
+                ' A cancelled, empty or non-numeric entry gives 0 from Val, which still adds to
+                ' the sum and counts in the divisor.
+                nota = Val(InputBox("Introduzca la nota de la clase #" & i))
+                ' The list is not cleared here, so each run appends below the previous one.
+                ListBoxResultado.Items.Add("En la clase #" & i & "   tiene:" & nota)
+                indice = indice + nota
+
+            Next i
+
+            ' Example: grades 80, 90 and 70 with contador 3 give 240 / 3 = 80.
+            indicedeperiodo = indice / contador
+
+            ' The blank item separates one run from the next.
+            ListBoxResultado.Items.Add("")
+            TextBoxElindicedeloeriodoes.Text = "El indice del periodo es: " & indicedeperiodo
+
+        End If
+    End Sub
+
+    Private Sub ButtonLimpiarDatos_Click(sender As Object, e As EventArgs) Handles ButtonLimpiarDatos.Click
+
+        ComboBoxCantidaddeClases.Text = "SELECCIONE"
+
+
+        ListBoxResultado.Items.Clear()
+        TextBoxElindicedeloeriodoes.Clear()
+        ComboBoxCantidaddeClases.Focus()
+
+    End Sub
+
+    ''' <summary>
+    ''' Letters, digits and spaces are blocked, so the count is chosen only from the list.
+    ''' </summary>
+    Private Sub ComboBoxCantidaddeClases_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxCantidaddeClases.KeyPress
+
+        If Char.IsLetter(e.KeyChar) Then
+
+            e.Handled = True
+            MsgBox("No se puede escribir aqui mi loco ", MsgBoxStyle.Critical)
+            ComboBoxCantidaddeClases.Focus()
+        ElseIf Char.IsNumber(e.KeyChar) Then
+            e.Handled = True
+            MsgBox("No se puede escribir aqui mi loco ", MsgBoxStyle.Critical)
+            ComboBoxCantidaddeClases.Focus()
+
+        ElseIf Char.IsSeparator(e.KeyChar) Then
+
+            e.Handled = True
+            MsgBox("No se puede agregar espacios", MsgBoxStyle.Critical)
+        End If
+    End Sub
+
+    Private Sub TextBoxElindicedeloeriodoes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxElindicedeloeriodoes.KeyPress
+
+
+        If Char.IsLetter(e.KeyChar) Then
+
+            e.Handled = True
+            MsgBox("No se puede escribir aqui mi loco no entendes", MsgBoxStyle.Critical)
+            ComboBoxCantidaddeClases.Focus()
+        ElseIf Char.IsNumber(e.KeyChar) Then
+            e.Handled = True
+            MsgBox("No se puede escribir aqui mi loco no entendes", MsgBoxStyle.Critical)
+            ComboBoxCantidaddeClases.Focus()
+
+        ElseIf Char.IsSeparator(e.KeyChar) Then
+
+            e.Handled = True
+            MsgBox("No se puede agregar espacios", MsgBoxStyle.Critical)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This clears this window's data before showing the overall-average window.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonCalcularelIndiceGlobal.Click
+
+        ComboBoxCantidaddeClases.Text = "SELECCIONE"
+
+        ListBoxResultado.Items.Clear()
+        TextBoxElindicedeloeriodoes.Clear()
+
+        Form2.Show()
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ButtonSalir.Click
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Me.Opacity = 0.9
+
+    End Sub
+
+    Private Sub ListBoxResultado_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxResultado.SelectedIndexChanged
+
+        Me.Opacity = 0.9
+
+    End Sub
+
+    Private Sub TextBoxElindicedeloeriodoes_TextChanged(sender As Object, e As EventArgs) Handles TextBoxElindicedeloeriodoes.TextChanged
+
+        Me.Opacity = 0.9
+
+    End Sub
+End Class
