@@ -42,6 +42,19 @@ Public Class Form1Tests
         Return form
     End Function
 
+    Private Shared Function ShownWithAGrade() As Form1
+        Dim form = Shown()
+        form.ComboBoxCantidaddeClases.SelectedIndex = 0
+        Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, "75")
+        Return form
+    End Function
+
+    Private Shared Sub AssertCleared(form As Form1)
+        Assert.Equal("SELECCIONE", form.ComboBoxCantidaddeClases.Text)
+        Assert.Empty(form.ListBoxResultado.Items)
+        Assert.Equal("", form.TextBoxElindicedeloeriodoes.Text)
+    End Sub
+
     <Fact>
     Public Sub IngresarLaNota_AveragesTheGradesAndWarnsWithoutACount()
         Dim form = Shown()
@@ -58,14 +71,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LimpiarDatos_ResetsTheCountListAndResult()
-        Dim form = Shown()
-        form.ComboBoxCantidaddeClases.SelectedIndex = 0
-        Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, "75")
+        Dim form = ShownWithAGrade()
 
         form.ButtonLimpiarDatos.PerformClick()
-        Assert.Equal("SELECCIONE", form.ComboBoxCantidaddeClases.Text)
-        Assert.Empty(form.ListBoxResultado.Items)
-        Assert.Equal("", form.TextBoxElindicedeloeriodoes.Text)
+        AssertCleared(form)
         form.Close()
     End Sub
 
@@ -91,14 +100,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CalcularElIndiceGlobal_ClearsThisWindowAndAveragesThePeriods()
-        Dim form = Shown()
-        form.ComboBoxCantidaddeClases.SelectedIndex = 0
-        Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, "75")
+        Dim form = ShownWithAGrade()
 
         form.ButtonCalcularelIndiceGlobal.PerformClick()
-        Assert.Equal("SELECCIONE", form.ComboBoxCantidaddeClases.Text)
-        Assert.Empty(form.ListBoxResultado.Items)
-        Assert.Equal("", form.TextBoxElindicedeloeriodoes.Text)
+        AssertCleared(form)
 
         Dim ventana = Application.OpenForms.OfType(Of Form2)().Single()
         Assert.True(ventana.Visible)
