@@ -8,9 +8,9 @@ Public Class Form1
 
     Private Sub ButtonIniciaraingresarlasnotas_Click(sender As Object, e As EventArgs) Handles ButtonIniciaraingresarlasnotas.Click
 
-        ' The exact placeholder text is the only guard. Without it, Val gives 0, the loop is
-        ' skipped and 0/0 shows NaN.
-        If ComboBoxCantidaddeClases.Text = "SELECCIONE" Then
+        ' The placeholder, or a count edited away to no number, gives less than 1 from Val
+        ' and is refused here, so no 0/0 reaches the result.
+        If Val(ComboBoxCantidaddeClases.Text) < 1 Then
 
             MsgBox("Deber seleccionar la cantidad de Clases Antes de continuar", MsgBoxStyle.Exclamation)
 
@@ -23,12 +23,16 @@ Public Class Form1
             Dim nota As Double
             Dim indice As Double = 0
             Dim indicedeperiodo As Double
+            Dim entrada As String
 
             For i = 1 To contador
 
-                ' A cancelled, empty or non-numeric entry gives 0 from Val, which still adds to
-                ' the sum and counts in the divisor.
-                nota = Val(InputBox("Introduzca la nota de la clase #" & i))
+                ' A cancelled or empty entry stops the run; a non-numeric one is asked again.
+                Do
+                    entrada = InputBox("Introduzca la nota de la clase #" & i)
+                    If entrada = "" Then Exit Sub
+                Loop Until IsNumeric(entrada)
+                nota = Val(entrada)
                 ' The list is not cleared here, so each run appends below the previous one.
                 ListBoxResultado.Items.Add("En la clase #" & i & "   tiene:" & nota)
                 indice = indice + nota

@@ -2,7 +2,7 @@ Public Class Form2
 
     Private Sub ButtonIngresarelindice_Click(sender As Object, e As EventArgs) Handles ButtonIngresarelindice.Click
 
-        If ComboBoxCantidaddePeriodos.Text = "SELECCIONE" Then
+        If Val(ComboBoxCantidaddePeriodos.Text) < 1 Then
 
             MsgBox("Deber seleccionar la cantidad de Periodos Antes de continuar", MsgBoxStyle.Exclamation)
 
@@ -13,10 +13,15 @@ Public Class Form2
             Dim indicedeperiodo As Double
             Dim suma As Double = 0
             Dim indiceglobal As Double
+            Dim entrada As String
 
             For i = 1 To contador
 
-                indicedeperiodo = Val(InputBox("Introduzca el indice del periodo #" & i))
+                Do
+                    entrada = InputBox("Introduzca el indice del periodo #" & i)
+                    If entrada = "" Then Exit Sub
+                Loop Until IsNumeric(entrada)
+                indicedeperiodo = Val(entrada)
                 ListBoxResultado.Items.Add("En el periodo #" & i & "   tiene:" & indicedeperiodo)
                 suma = suma + indicedeperiodo
 

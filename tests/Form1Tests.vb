@@ -59,10 +59,14 @@ Public Class Form1Tests
     Public Sub IngresarLaNota_AveragesTheGradesAndWarnsWithoutACount()
         Dim form = Shown()
         Assert.Equal(1, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick))
+        form.ComboBoxCantidaddeClases.Text = "SELECCIO"
+        Assert.Equal(1, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick))
         Assert.Empty(form.ListBoxResultado.Items)
 
+        ' A non-numeric grade is asked again; a cancelled one stops the run.
         form.ComboBoxCantidaddeClases.SelectedIndex = 2
-        Assert.Equal(3, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, "80", "90", "70"))
+        Assert.Equal(4, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, "80", "abc", "90", "70"))
+        Assert.Equal(1, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, ""))
         Assert.Equal({"En la clase #1   tiene:80", "En la clase #2   tiene:90", "En la clase #3   tiene:70", ""},
                      form.ListBoxResultado.Items.Cast(Of String)())
         Assert.Equal("El indice del periodo es: 80", form.TextBoxElindicedeloeriodoes.Text)
@@ -108,10 +112,12 @@ Public Class Form1Tests
         Dim ventana = Application.OpenForms.OfType(Of Form2)().Single()
         Assert.True(ventana.Visible)
         Assert.Equal(1, Answer(AddressOf ventana.ButtonIngresarelindice.PerformClick))
+        ventana.ComboBoxCantidaddePeriodos.Text = ""
+        Assert.Equal(1, Answer(AddressOf ventana.ButtonIngresarelindice.PerformClick))
         Assert.Empty(ventana.ListBoxResultado.Items)
 
         ventana.ComboBoxCantidaddePeriodos.SelectedIndex = 1
-        Assert.Equal(2, Answer(AddressOf ventana.ButtonIngresarelindice.PerformClick, "80", "90"))
+        Assert.Equal(3, Answer(AddressOf ventana.ButtonIngresarelindice.PerformClick, "80", "abc", "90"))
         Assert.Equal({"En el periodo #1   tiene:80", "En el periodo #2   tiene:90", ""},
                      ventana.ListBoxResultado.Items.Cast(Of String)())
         Assert.Equal("El indice global es: 85", ventana.TextBoxElindiceglobales.Text)
