@@ -105,7 +105,7 @@ Public Class Form1
     ''' <summary>
     ''' This clears this window's data before showing the overall-average window.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonCalcularelIndiceGlobal.Click
+    Private Sub ButtonCalcularelIndiceGlobal_Click(sender As Object, e As EventArgs) Handles ButtonCalcularelIndiceGlobal.Click
 
         ComboBoxCantidaddeClases.Text = "SELECCIONE"
 
@@ -116,7 +116,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ButtonSalir.Click
+    Private Sub ButtonSalir_Click(sender As Object, e As EventArgs) Handles ButtonSalir.Click
 
         Me.Close()
 
