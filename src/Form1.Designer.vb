@@ -29,7 +29,7 @@ Partial Class Form1
         Me.ListBoxResultado = New System.Windows.Forms.ListBox()
         Me.ButtonLimpiarDatos = New System.Windows.Forms.Button()
         Me.ComboBoxCantidaddeClases = New System.Windows.Forms.ComboBox()
-        Me.TextBoxElindicedeloeriodoes = New System.Windows.Forms.TextBox()
+        Me.TextBoxElindicedelperiodoes = New System.Windows.Forms.TextBox()
         Me.ButtonCalcularelIndiceGlobal = New System.Windows.Forms.Button()
         Me.ButtonSalir = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -123,16 +123,16 @@ Partial Class Form1
         Me.ComboBoxCantidaddeClases.TabIndex = 11
         Me.ComboBoxCantidaddeClases.Text = "SELECCIONE"
         '
-        'TextBoxElindicedeloeriodoes
+        'TextBoxElindicedelperiodoes
         '
-        Me.TextBoxElindicedeloeriodoes.BackColor = System.Drawing.Color.Black
-        Me.TextBoxElindicedeloeriodoes.Font = New System.Drawing.Font("Sitka Small", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBoxElindicedeloeriodoes.ForeColor = System.Drawing.Color.White
-        Me.TextBoxElindicedeloeriodoes.Location = New System.Drawing.Point(130, 129)
-        Me.TextBoxElindicedeloeriodoes.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBoxElindicedeloeriodoes.Name = "TextBoxElindicedeloeriodoes"
-        Me.TextBoxElindicedeloeriodoes.Size = New System.Drawing.Size(200, 21)
-        Me.TextBoxElindicedeloeriodoes.TabIndex = 12
+        Me.TextBoxElindicedelperiodoes.BackColor = System.Drawing.Color.Black
+        Me.TextBoxElindicedelperiodoes.Font = New System.Drawing.Font("Sitka Small", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBoxElindicedelperiodoes.ForeColor = System.Drawing.Color.White
+        Me.TextBoxElindicedelperiodoes.Location = New System.Drawing.Point(130, 129)
+        Me.TextBoxElindicedelperiodoes.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextBoxElindicedelperiodoes.Name = "TextBoxElindicedelperiodoes"
+        Me.TextBoxElindicedelperiodoes.Size = New System.Drawing.Size(200, 21)
+        Me.TextBoxElindicedelperiodoes.TabIndex = 12
         '
         'ButtonCalcularelIndiceGlobal
         '
@@ -188,7 +188,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.ButtonSalir)
         Me.Controls.Add(Me.ButtonCalcularelIndiceGlobal)
-        Me.Controls.Add(Me.TextBoxElindicedeloeriodoes)
+        Me.Controls.Add(Me.TextBoxElindicedelperiodoes)
         Me.Controls.Add(Me.ComboBoxCantidaddeClases)
         Me.Controls.Add(Me.ButtonLimpiarDatos)
         Me.Controls.Add(Me.ListBoxResultado)
@@ -210,7 +210,7 @@ Partial Class Form1
     Friend WithEvents ListBoxResultado As ListBox
     Friend WithEvents ButtonLimpiarDatos As Button
     Friend WithEvents ComboBoxCantidaddeClases As ComboBox
-    Friend WithEvents TextBoxElindicedeloeriodoes As TextBox
+    Friend WithEvents TextBoxElindicedelperiodoes As TextBox
     Friend WithEvents ButtonCalcularelIndiceGlobal As Button
     Friend WithEvents ButtonSalir As Button
     Friend WithEvents Label2 As Label

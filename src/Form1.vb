@@ -44,7 +44,7 @@ Public Class Form1
 
             ' The blank item separates one run from the next.
             ListBoxResultado.Items.Add("")
-            TextBoxElindicedeloeriodoes.Text = "El indice del periodo es: " & indicedeperiodo
+            TextBoxElindicedelperiodoes.Text = "El indice del periodo es: " & indicedeperiodo
 
         End If
     End Sub
@@ -55,7 +55,7 @@ Public Class Form1
 
 
         ListBoxResultado.Items.Clear()
-        TextBoxElindicedeloeriodoes.Clear()
+        TextBoxElindicedelperiodoes.Clear()
         ComboBoxCantidaddeClases.Focus()
 
     End Sub
@@ -82,7 +82,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBoxElindicedeloeriodoes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxElindicedeloeriodoes.KeyPress
+    Private Sub TextBoxElindicedelperiodoes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxElindicedelperiodoes.KeyPress
 
 
         If Char.IsLetter(e.KeyChar) Then
@@ -110,7 +110,7 @@ Public Class Form1
         ComboBoxCantidaddeClases.Text = "SELECCIONE"
 
         ListBoxResultado.Items.Clear()
-        TextBoxElindicedeloeriodoes.Clear()
+        TextBoxElindicedelperiodoes.Clear()
 
         Form2.Show()
 
@@ -134,7 +134,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBoxElindicedeloeriodoes_TextChanged(sender As Object, e As EventArgs) Handles TextBoxElindicedeloeriodoes.TextChanged
+    Private Sub TextBoxElindicedelperiodoes_TextChanged(sender As Object, e As EventArgs) Handles TextBoxElindicedelperiodoes.TextChanged
 
         Me.Opacity = 0.9
 

@@ -52,7 +52,7 @@ Public Class Form1Tests
     Private Shared Sub AssertCleared(form As Form1)
         Assert.Equal("SELECCIONE", form.ComboBoxCantidaddeClases.Text)
         Assert.Empty(form.ListBoxResultado.Items)
-        Assert.Equal("", form.TextBoxElindicedeloeriodoes.Text)
+        Assert.Equal("", form.TextBoxElindicedelperiodoes.Text)
     End Sub
 
     <Fact>
@@ -69,7 +69,7 @@ Public Class Form1Tests
         Assert.Equal(1, Answer(AddressOf form.ButtonIniciaraingresarlasnotas.PerformClick, ""))
         Assert.Equal({"En la clase #1   tiene:80", "En la clase #2   tiene:90", "En la clase #3   tiene:70", ""},
                      form.ListBoxResultado.Items.Cast(Of String)())
-        Assert.Equal("El indice del periodo es: 80", form.TextBoxElindicedeloeriodoes.Text)
+        Assert.Equal("El indice del periodo es: 80", form.TextBoxElindicedelperiodoes.Text)
         form.Close()
     End Sub
 
@@ -85,7 +85,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub KeyGuards_SwallowLettersDigitsAndSpacesWithAWarning()
         Dim form = Shown()
-        For Each box As Control In {form.ComboBoxCantidaddeClases, CType(form.TextBoxElindicedeloeriodoes, Control)}
+        For Each box As Control In {form.ComboBoxCantidaddeClases, CType(form.TextBoxElindicedelperiodoes, Control)}
             For Each key In "a5 "
                 Dim handled As Boolean
                 Assert.Equal(1, Answer(Sub() handled = Press(box, key)))
